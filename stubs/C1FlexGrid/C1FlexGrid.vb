@@ -25,10 +25,7 @@ Public Class C1FlexGrid
     End Property
 
     ' Binds the data in place of the empty columns; the fixed column stays.
-    Public Shadows Property DataSource As Object
-        Get
-            Return MyBase.DataSource
-        End Get
+    Public Shadows WriteOnly Property DataSource As Object
         Set(value As Object)
             Columns.Clear()
             MyBase.DataSource = value
